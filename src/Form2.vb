@@ -117,7 +117,7 @@ Public Class Form2
             spaces = 18
         End If
 
-        Dim imgbase As Image = Image.FromFile("C:\Users\Chris Baker\Documents\Visual Studio 2010\Projects\Math\Math\sighttempt.bmp")
+        Dim imgbase As Image = Image.FromFile(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "sighttempt.bmp"))
         Dim img As New Bitmap(imgbase.Width, imgbase.Height)
         Dim grfx = Graphics.FromImage(img)
         grfx.DrawImageUnscaled(imgbase, 0, 0)
