@@ -381,7 +381,7 @@ Public Class Form1
         Button2.BackColor = Color.Azure
         Button3.BackColor = Color.Red
         rgo = True
-        If began = False AndAlso rsgo = True Then
+        If began = False AndAlso rgo = True Then
             Begin.Visible = True
         End If
     End Sub
