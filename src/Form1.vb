@@ -445,5 +445,9 @@ Public Class Form1
         Sign.Text = "-"
     End Sub
 
+    Private Sub ExitToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ExitToolStripMenuItem.Click
+        Me.Close()
+    End Sub
+
 
 End Class
