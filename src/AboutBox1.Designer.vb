@@ -49,16 +49,12 @@ Partial Class AboutBox1
         '
         'AboutBox1
         '
-        Me.AcceptButton = Me.OKButton
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.ClientSize = New System.Drawing.Size(284, 105)
         Me.Controls.Add(Me.OKButton)
         Me.Controls.Add(Me.LabelVersion)
         Me.Controls.Add(Me.LabelTitle)
-        Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedDialog
-        Me.MaximizeBox = False
-        Me.MinimizeBox = False
         Me.Name = "AboutBox1"
         Me.ResumeLayout(False)
         Me.PerformLayout()

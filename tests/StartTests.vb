@@ -12,7 +12,6 @@ Public Class StartTests
 
     <Fact>
     Public Sub StartMakesTheMathWindowMainAndOpensTheSightWordsWindow()
-        RALTANEX.My.MySettings.Default.Grade = 1
         Dim main = New Start().Open()
 
         Assert.IsType(Of Form1)(main)
