@@ -303,7 +303,8 @@ Public Class Form1
         If lvlselect = 1 Then
             one.Text = Format((Rnd() * 5) + 1, "##")
 
-            ' The divisor is at least 3 here and at least 10 at level 2, so it is never zero.
+            ' The divisor is at least 3 here and at least 10 at level 2. Before a level is picked
+            ' none is drawn, and the division below is skipped.
             Two.Text = Format((Rnd() * 5) + 3, "##")
             ' The first operand becomes the product of the two draws, so the integer division
             ' below is always exact. With 4 and 6 drawn, the problem is 24 ÷ 6 and the answer is
@@ -318,7 +319,7 @@ Public Class Form1
             one.Text = Val(one.Text) * Val(Two.Text)
         End If
 
-        answer = Val(one.Text) \ Val(Two.Text)
+        If Val(Two.Text) <> 0 Then answer = Val(one.Text) \ Val(Two.Text)
 
         Answer1.Text = Val(answer)
         Answer2.Text = Val(Answer1.Text) + 1

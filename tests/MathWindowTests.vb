@@ -93,6 +93,8 @@ Public Class MathWindowTests
 
     <Fact>
     Public Sub ToolbarMenuSwitchesTheOperationAndDrawsAProblem()
+        window.DivisionToolStripMenuItem.PerformClick()
+        Assert.Equal("÷", window.Sign.Text)
         window.Button3.PerformClick()
         Dim picks = {
             (window.AdditionToolStripMenuItem, "+", New Func(Of Double, Double, Double)(Function(a, b) a + b)),
