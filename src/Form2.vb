@@ -47,7 +47,7 @@ Public Class Form2
     Private Sub Form2_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Val returns a Double; a stored grade outside 0 to 255 throws when converted to Byte.
         grade = Val(My.Settings.Grade)
-        Label2.Text = My.Settings.Word
+        Label2.Text = My.Settings.Word + 1
         Me.Text = "Welcome to SightWord       " & My.Settings.Name
         lbllvl.Text = My.Settings.Grade
         lblword.Text = My.Settings.Word
@@ -160,7 +160,7 @@ Public Class Form2
         lblword.Text = (1)
         loadcard(Lista.Items(0))
         My.Settings.Grade = 1
-        My.Settings.Word = 1
+        My.Settings.Word = 0
     End Sub
     Private Sub Level2ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Level2ToolStripMenuItem.Click
         grade = 2
@@ -172,7 +172,7 @@ Public Class Form2
         loadcard(ListB.Items(0))
         lbllvl.Text = (2)
         My.Settings.Grade = 2
-        My.Settings.Word = 1
+        My.Settings.Word = 0
     End Sub
     Private Sub Level3ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Level3ToolStripMenuItem.Click
         grade = 3
@@ -184,7 +184,7 @@ Public Class Form2
         loadcard(ListC.Items(0))
         lbllvl.Text = (3)
         My.Settings.Grade = 3
-        My.Settings.Word = 1
+        My.Settings.Word = 0
     End Sub
     Private Sub ZaraslistToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ZaraslistToolStripMenuItem.Click
         grade = 0
@@ -196,7 +196,7 @@ Public Class Form2
         loadcard(Listd.Items(0))
         lbllvl.Text = (0)
         My.Settings.Grade = 0
-        My.Settings.Word = 1
+        My.Settings.Word = 0
     End Sub
 
 

@@ -52,7 +52,6 @@ Public Class SightWordsWindowTests
     <Fact>
     Public Sub NextShowsTheNextCardAndSavesThePositionForTheNextStart()
         Open(1, 0)
-        window.Button2.PerformClick()
         Dim card = CardFile("use")
         window.Button2.PerformClick()
 
@@ -70,7 +69,7 @@ Public Class SightWordsWindowTests
 
     <Fact>
     Public Sub NextWrapsToTheFirstWordAfterTheLast()
-        Open(0, 14)
+        Open(0, 13)
         Dim card = CardFile("Bingo")
         window.Button2.PerformClick()
         Assert.True(IO.File.Exists(card))
@@ -78,7 +77,7 @@ Public Class SightWordsWindowTests
         Assert.Equal(0, settings.Word)
         window.Dispose()
 
-        Open(1, 93)
+        Open(1, 92)
         window.Button2.PerformClick()
         window.Button2.PerformClick()
         Assert.Equal("0", window.Label2.Text)
