@@ -4,10 +4,12 @@ Public Class Form2
     ''' </summary>
     Public grade As Byte
     ''' <summary>
-    ''' Counts Label2 from one: Items(n - 1) is drawn, and n wraps to 1 after Count.
+    ''' Counts Label2 from one: Items(n - 1) is drawn, and n wraps to 1 after Count. A 0 left by
+    ''' Button2 or a level counts as 1.
     ''' </summary>
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         PictureBox2.Image = PictureBox1.Image.Clone
+        If Val(Label2.Text) < 1 Then Label2.Text = 1
         If grade = 1 Then
             loadcard(Lista.Items(Val(Label2.Text - 1)))
             If Val(Label2.Text) = Lista.Items.Count Then
@@ -136,11 +138,13 @@ Public Class Form2
     End Sub
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
         PictureBox2.Image = PictureBox1.Image.Clone
+        If Val(Label2.Text) < 1 Then Label2.Text = 1
         loadcard(Listd.Items(Val(Label2.Text - 1)))
         If Val(Label2.Text) = Listd.Items.Count Then
             Label2.Text = 1
+        Else
+            Label2.Text = Val(Label2.Text) + 1
         End If
-        Label2.Text = Val(Label2.Text) + 1
 
     End Sub
 

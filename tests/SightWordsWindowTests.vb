@@ -75,6 +75,14 @@ Public Class SightWordsWindowTests
         Assert.True(IO.File.Exists(card))
         Assert.Equal("0", window.Label2.Text)
         Assert.Equal(0, settings.Word)
+
+        ' The hidden Button3 steps through Mayaslist counting from one, and wraps after the last.
+        window.Button3.Visible = True
+        window.Button3.PerformClick()
+        Assert.Equal("2", window.Label2.Text)
+        window.Label2.Text = "15"
+        window.Button3.PerformClick()
+        Assert.Equal("1", window.Label2.Text)
         window.Dispose()
 
         Open(1, 92)
@@ -82,6 +90,9 @@ Public Class SightWordsWindowTests
         window.Button2.PerformClick()
         Assert.Equal("0", window.Label2.Text)
         Assert.False(Inked(window.PictureBox2.Image))
+        ' Button1, under the card, counts from one too.
+        window.Button1.PerformClick()
+        Assert.Equal("2", window.Label2.Text)
     End Sub
 
     <Fact>
