@@ -8,6 +8,7 @@ Public Class Form2
     ''' Button2 or a level counts as 1.
     ''' </summary>
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+        PictureBox2.Image.Dispose()
         PictureBox2.Image = PictureBox1.Image.Clone
         If Val(Label2.Text) < 1 Then Label2.Text = 1
         If grade = 1 Then
@@ -130,13 +131,17 @@ Public Class Form2
         Else
             grfx.DrawString(word, Label1.Font, Brushes.Black, New RectangleF((PictureBox2.Width / spaces), PictureBox2.Height / 2 - 40, 0, 50))
         End If
+        grfx.Dispose()
+        imgbase.Dispose()
 
+        PictureBox2.Image.Dispose()
         PictureBox2.Image = img
         Dim path As String = Environment.GetFolderPath(Environment.SpecialFolder.MyPictures)
         path = path & "\" & word & ".jpg"
-        img.Save(path)
+        img.Save(path, Imaging.ImageFormat.Jpeg)
     End Sub
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
+        PictureBox2.Image.Dispose()
         PictureBox2.Image = PictureBox1.Image.Clone
         If Val(Label2.Text) < 1 Then Label2.Text = 1
         loadcard(Listd.Items(Val(Label2.Text - 1)))
@@ -210,6 +215,7 @@ Public Class Form2
     ''' </summary>
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         ' The hidden PictureBox1 holds the blank card, which stays shown when no card is drawn.
+        PictureBox2.Image.Dispose()
         PictureBox2.Image = PictureBox1.Image.Clone
         If grade = 1 Then
             ' 93 is the last index of Lista's 94 words; past it the counter resets to 0 without
