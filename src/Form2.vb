@@ -94,29 +94,28 @@ Public Class Form2
     ''' Length and appear in the file name.
     ''' </summary>
     Private Sub loadcard(ByVal word As String)
-        Dim strc As String = word
         Dim spaces As Integer
         ' Divisor for the text's left edge, x = PictureBox2.Width / spaces, so a width of 206 and
         ' a five-letter word give 206 / 7, about 29. An empty word leaves spaces at 0.
-        If strc.Length = 3 Or strc.Length = 4 Then
+        If word.Length = 3 Or word.Length = 4 Then
             spaces = 4
         End If
-        If strc.Length = 5 Then
+        If word.Length = 5 Then
             spaces = 7
         End If
-        If strc.Length = 6 Then
+        If word.Length = 6 Then
             spaces = 8
         End If
-        If strc.Length = 7 Then
+        If word.Length = 7 Then
             spaces = 15
         End If
-        If strc.Length = 1 Then
+        If word.Length = 1 Then
             spaces = 2
         End If
-        If strc.Length = 2 Then
+        If word.Length = 2 Then
             spaces = 3
         End If
-        If strc.Length = 8 Then
+        If word.Length = 8 Then
             spaces = 18
         End If
 
