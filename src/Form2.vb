@@ -12,7 +12,7 @@ Public Class Form2
         PictureBox2.Image = PictureBox1.Image.Clone
         If Val(Label2.Text) < 1 Then Label2.Text = 1
         If grade = 1 Then
-            loadcard(Lista.Items(Val(Label2.Text - 1)))
+            loadcard(Lista.Items(Label2.Text - 1))
             If Val(Label2.Text) = Lista.Items.Count Then
                 Label2.Text = 1
             Else
@@ -20,14 +20,14 @@ Public Class Form2
             End If
         End If
         If grade = 2 Then
-            loadcard(ListB.Items(Val(Label2.Text - 1)))
+            loadcard(ListB.Items(Label2.Text - 1))
             If Val(Label2.Text) = ListB.Items.Count Then
                 Label2.Text = 1
             Else
                 Label2.Text = Val(Label2.Text) + 1
             End If
         ElseIf grade = 3 Then
-            loadcard(ListC.Items(Val(Label2.Text - 1)))
+            loadcard(ListC.Items(Label2.Text - 1))
 
             If Val(Label2.Text) = ListC.Items.Count Then
                 Label2.Text = 1
@@ -36,7 +36,7 @@ Public Class Form2
             End If
         End If
         If grade = 0 Then
-            loadcard(Listd.Items(Val(Label2.Text - 1)))
+            loadcard(Listd.Items(Label2.Text - 1))
             If Val(Label2.Text) = Listd.Items.Count Then
                 Label2.Text = 1
             Else
@@ -48,8 +48,8 @@ Public Class Form2
 
 
     Private Sub Form2_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        ' Val returns a Double; a stored grade outside 0 to 255 throws when converted to Byte.
-        grade = Val(My.Settings.Grade)
+        ' A stored grade outside 0 to 255 throws when converted to Byte.
+        grade = My.Settings.Grade
         Label2.Text = My.Settings.Word + 1
         Me.Text = "Welcome to SightWord       " & My.Settings.Name
         lbllvl.Text = My.Settings.Grade
@@ -143,7 +143,7 @@ Public Class Form2
         PictureBox2.Image.Dispose()
         PictureBox2.Image = PictureBox1.Image.Clone
         If Val(Label2.Text) < 1 Then Label2.Text = 1
-        loadcard(Listd.Items(Val(Label2.Text - 1)))
+        loadcard(Listd.Items(Label2.Text - 1))
         If Val(Label2.Text) = Listd.Items.Count Then
             Label2.Text = 1
         Else
